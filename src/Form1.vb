@@ -22,6 +22,7 @@ Public Class Form1
                 PictureBox1.Image.Save(dialog.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, dialog.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

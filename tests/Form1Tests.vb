@@ -33,10 +33,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SaveBeforeCaptureWritesNothing()
+    Public Sub SaveBeforeCaptureWritesNothingAndShowsAnError()
         Using form As New Form1()
             form.Show()
             Assert.Empty(Directory.GetFiles(SaveInTestFolder(form)))
+            Assert.Equal(2, WindowsAccepted)
         End Using
     End Sub
 
@@ -44,19 +45,23 @@ Public Class Form1Tests
         CType(form.Controls(button), Button).PerformClick()
     End Sub
 
-    ' Clicks Save Screenshot with an emptied test folder as the current directory and accepts the dialog with
-    ' the name it offers. The folder is always the same one, since Mono's dialog opens the last folder saved in.
+    Private Shared WindowsAccepted As Integer
+
+    ' Clicks Save Screenshot with an emptied test folder as the current directory, accepts the dialog with
+    ' the name it offers and then any message box, counting them in WindowsAccepted. The folder is always the
+    ' same one, since Mono's dialog opens the last folder saved in.
     Private Shared Function SaveInTestFolder(form As Form) As String
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "SimpleScreenCaptureMini.Tests")).FullName
         For Each file In Directory.GetFiles(folder)
             IO.File.Delete(file)
         Next
         Environment.CurrentDirectory = folder
+        WindowsAccepted = 0
         Using accept As New Timer() With {.Interval = 500}
             AddHandler accept.Tick, Sub()
                                         For Each open As Form In Application.OpenForms
-                                            If open IsNot form AndAlso open.AcceptButton IsNot Nothing Then
-                                                accept.Stop()
+                                            If open IsNot form AndAlso open.Visible AndAlso open.AcceptButton IsNot Nothing Then
+                                                WindowsAccepted += 1
                                                 open.AcceptButton.PerformClick()
                                                 Exit For
                                             End If
