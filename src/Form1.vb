@@ -8,7 +8,10 @@ Public Class Form1
         Graphx = Graphics.FromImage(Image)
         ' SourceCopy overwrites every pixel, so the new bitmap needs no clearing first.
         Graphx.CopyFromScreen(Screenshot.X, Screenshot.Y, 0, 0, Screenshot.Size, CopyPixelOperation.SourceCopy)
+        Graphx.Dispose()
+        Dim Previous = PictureBox1.Image
         PictureBox1.Image = Image
+        If Previous IsNot Nothing Then Previous.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
