@@ -1,13 +1,13 @@
 Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim Screenshot As Rectangle = Screen.PrimaryScreen.Bounds
+        Dim ScreenBounds As Rectangle = Screen.PrimaryScreen.Bounds
         Dim Graphx As Graphics
         ' Sized to the primary screen in pixels (e.g. 1920x1080); the preview box only scales it
         ' when drawing, via StretchImage.
-        Dim Image As New Bitmap(Screenshot.Width, Screenshot.Height, Imaging.PixelFormat.Format32bppArgb)
+        Dim Image As New Bitmap(ScreenBounds.Width, ScreenBounds.Height, Imaging.PixelFormat.Format32bppArgb)
         Graphx = Graphics.FromImage(Image)
         ' SourceCopy overwrites every pixel, so the new bitmap needs no clearing first.
-        Graphx.CopyFromScreen(Screenshot.X, Screenshot.Y, 0, 0, Screenshot.Size, CopyPixelOperation.SourceCopy)
+        Graphx.CopyFromScreen(ScreenBounds.X, ScreenBounds.Y, 0, 0, ScreenBounds.Size, CopyPixelOperation.SourceCopy)
         Graphx.Dispose()
         Dim Previous = PictureBox1.Image
         PictureBox1.Image = Image
